@@ -1,0 +1,3 @@
+Public Class DataSet2
+    Inherits System.Data.DataSet
+End Class

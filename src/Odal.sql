@@ -1,0 +1,5 @@
+CREATE TABLE Användare (
+    ID INTEGER PRIMARY KEY,
+    Anv TEXT,
+    Lösen TEXT
+);
