@@ -1,0 +1,35 @@
+Public Class AnvändareTests
+    Inherits FormTest
+
+    Private ReadOnly användare As Form5
+
+    Public Sub New()
+        Run("Odal", "INSERT INTO Användare (ID, Anv, Lösen) VALUES (1, ?, ?), (2, ?, ?), (3, ?, ?)", "anna", "anna1", "bo", "bo2", "cia", "xyz")
+        användare = Shown(New Form5)
+    End Sub
+
+    <Fact>
+    Public Sub HämtaListsEveryUser()
+        användare.Button1.PerformClick()
+        Assert.Equal({"anna|1", "bo|2", "cia|3"}, Listed(användare.DataSet11.Användare, "Anv", "ID"))
+    End Sub
+
+    <Fact>
+    Public Sub SökListsTheUsersWhoseNameAndPasswordAreLikeTheText()
+        användare.Button1.PerformClick()
+        användare.TextBox1.Text = "%a%"
+        användare.Button3.PerformClick()
+        Assert.Equal({"anna"}, Listed(användare.DataSet11.Användare, "Anv"))
+    End Sub
+
+    <Fact>
+    Public Sub SparaWritesChangedAddedAndDeletedUsers()
+        användare.Button1.PerformClick()
+        Dim table As DataTable = användare.DataSet11.Användare
+        table.Rows.Find(1)("Lösen") = "nytt"
+        table.Rows.Find(2).Delete()
+        table.Rows.Add("dan", "d4", 4)
+        Assert.Equal("Databasen är uppdaterad", Click(användare.Button2))
+        Assert.Equal({"1|anna|nytt", "3|cia|xyz", "4|dan|d4"}, Rows("Odal", "SELECT ID, Anv, Lösen FROM Användare ORDER BY ID"))
+    End Sub
+End Class
