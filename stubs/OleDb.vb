@@ -15,22 +15,14 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbConnection
         Inherits Common.DbConnection
 
-        Private _connectionString As String = ""
         Friend Sqlite As Mono.Data.Sqlite.SqliteConnection
 
-        Public Overrides Property ConnectionString As String
-            Get
-                Return _connectionString
-            End Get
-            Set(ByVal value As String)
-                _connectionString = value
-            End Set
-        End Property
+        Public Overrides Property ConnectionString As String = ""
 
         ' C:\Program\SB Lorbenor\FAST\FAST.mdb is opened as FAST.mdb in the working folder.
         Public Overrides ReadOnly Property DataSource As String
             Get
-                For Each part As String In _connectionString.Split(";"c)
+                For Each part As String In ConnectionString.Split(";"c)
                     Dim pair() As String = part.Split(New Char() {"="c}, 2)
                     If pair(0).Trim().Equals("Data Source", StringComparison.OrdinalIgnoreCase) Then
                         Return pair(1).Substring(pair(1).LastIndexOf("\"c) + 1)
