@@ -16,10 +16,15 @@ Public MustInherit Class FormTest
         Environment.CurrentDirectory = _folder
     End Sub
 
+    Private Function Open(ByVal database As String) As Mono.Data.Sqlite.SqliteConnection
+        Dim connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(_folder, database & ".mdb"))
+        connection.Open()
+        Return connection
+    End Function
+
     ' Runs SQL on FAST.mdb or Odal.mdb, the values bound to its ? markers in order.
     Protected Sub Run(ByVal database As String, ByVal sql As String, ByVal ParamArray values() As Object)
-        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(_folder, database & ".mdb"))
-            connection.Open()
+        Using connection As Mono.Data.Sqlite.SqliteConnection = Open(database)
             Using command As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
                 For Each value As Object In values
                     command.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter() With {.Value = value})
@@ -32,8 +37,7 @@ Public MustInherit Class FormTest
     ' The rows a query gives, each as its cells joined by "|", NULL as empty.
     Protected Function Rows(ByVal database As String, ByVal sql As String) As List(Of String)
         Dim result As New List(Of String)()
-        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(_folder, database & ".mdb"))
-            connection.Open()
+        Using connection As Mono.Data.Sqlite.SqliteConnection = Open(database)
             Using reader As IDataReader = New Mono.Data.Sqlite.SqliteCommand(sql, connection).ExecuteReader()
                 While reader.Read()
                     Dim cells(reader.FieldCount - 1) As Object
