@@ -16,7 +16,8 @@ Public Class Form5
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         OleDbDataAdapter2.SelectCommand.Parameters.Item("Anv").Value = TextBox1.Text
-        OleDbDataAdapter2.SelectCommand.Parameters.Item("lösen").Value = TextBox1.Text
+        ' The form has no password box, so any password matches.
+        OleDbDataAdapter2.SelectCommand.Parameters.Item("lösen").Value = "%"
         ' Clear first, or Fill adds the matches to rows already shown.
         DataSet11.Clear()
         OleDbDataAdapter2.Fill(DataSet11)

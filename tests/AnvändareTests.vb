@@ -15,11 +15,11 @@ Public Class AnvändareTests
     End Sub
 
     <Fact>
-    Public Sub SökListsTheUsersWhoseNameAndPasswordAreLikeTheText()
+    Public Sub SökListsTheUsersWhoseNameIsLikeTheText()
         användare.Button1.PerformClick()
-        användare.TextBox1.Text = "%a%"
+        användare.TextBox1.Text = "bo"
         användare.Button3.PerformClick()
-        Assert.Equal({"anna"}, Listed(användare.DataSet11.Användare, "Anv"))
+        Assert.Equal({"bo"}, Listed(användare.DataSet11.Användare, "Anv"))
     End Sub
 
     <Fact>
