@@ -23,9 +23,13 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Rows are matched on all their original values; one changed in the database since loading
-        ' makes Update throw, skipping the message.
-        OleDbDataAdapter2.Update(DataSet11)
-        MessageBox.Show("Databasen är uppdaterad")
+        ' stops the save there, and its edits stay in the grid.
+        Try
+            OleDbDataAdapter2.Update(DataSet11)
+            MessageBox.Show("Databasen är uppdaterad")
+        Catch ex As DBConcurrencyException
+            MessageBox.Show("Sparandet avbröts: en post har ändrats av någon annan sedan den hämtades")
+        End Try
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

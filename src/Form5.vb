@@ -24,9 +24,13 @@ Public Class Form5
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' A row changed in the database since loading matches no WHERE clause, so Update throws.
-        Me.OleDbDataAdapter1.Update(DataSet11)
-        MessageBox.Show("Databasen är uppdaterad")
+        ' A row changed in the database since loading matches no WHERE clause, so the save stops there.
+        Try
+            Me.OleDbDataAdapter1.Update(DataSet11)
+            MessageBox.Show("Databasen är uppdaterad")
+        Catch ex As DBConcurrencyException
+            MessageBox.Show("Sparandet avbröts: en post har ändrats av någon annan sedan den hämtades")
+        End Try
     End Sub
 
 End Class

@@ -32,4 +32,14 @@ Public Class AnvändareTests
         Assert.Equal("Databasen är uppdaterad", Click(användare.Button2))
         Assert.Equal({"1|anna|nytt", "3|cia|xyz", "4|dan|d4"}, Rows("Odal", "SELECT ID, Anv, Lösen FROM Användare ORDER BY ID"))
     End Sub
+
+    <Fact>
+    Public Sub SparaStopsAtAUserChangedSinceItWasLoadedAndKeepsItsEdit()
+        användare.Button1.PerformClick()
+        Run("Odal", "UPDATE Användare SET Lösen = ? WHERE ID = ?", "annat", 1)
+        användare.DataSet11.Användare.Rows.Find(1)("Lösen") = "nytt"
+        Assert.Equal("Sparandet avbröts: en post har ändrats av någon annan sedan den hämtades", Click(användare.Button2))
+        Assert.Equal({"annat"}, Rows("Odal", "SELECT Lösen FROM Användare WHERE ID = 1"))
+        Assert.Equal("nytt", användare.DataSet11.Användare.Rows.Find(1)("Lösen"))
+    End Sub
 End Class

@@ -41,12 +41,13 @@ Public Class RegistreraTests
     End Sub
 
     <Fact>
-    Public Sub SparaThrowsForAFlatChangedSinceItWasLoaded()
+    Public Sub SparaStopsAtAFlatChangedSinceItWasLoadedAndKeepsItsEdit()
         registrera.Button1.PerformClick()
         Run("FAST", "UPDATE FAST SET Gata = ? WHERE ID = ?", "Storgatan 9", 1)
         registrera.DataSet11.FAST.Rows.Find(1)("BRF") = "Ekbacken"
-        Assert.Throws(Of DBConcurrencyException)(Function() Click(registrera.Button3))
+        Assert.Equal("Sparandet avbröts: en post har ändrats av någon annan sedan den hämtades", Click(registrera.Button3))
         Assert.Equal({"Odalen|Storgatan 9"}, Rows("FAST", "SELECT BRF, Gata FROM FAST WHERE ID = 1"))
+        Assert.Equal("Ekbacken", registrera.DataSet11.FAST.Rows.Find(1)("BRF"))
     End Sub
 
     <Fact>
